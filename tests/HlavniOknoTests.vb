@@ -9,9 +9,11 @@ Public Class HlavniOknoTests
     Private Shared ReadOnly overovana As String() = {"B", "40", "1000", "20", "100", "150", "1", "500", "2", "10", "100", "20", "200", "1", "200", "1", "20"}
     Private Shared ReadOnly jeden_vodic As String() = {"B", "40", "1000", "20", "100", "150", "1", "500", "1", "0", "0", "0", "0", "1", "200", "1", "20"}
 
-    Private Shared Function otevri() As Hlavni_okno
+    Private Shared Function otevri(overovane As String()) As Hlavni_okno
         Dim okno As Hlavni_okno = WindowsApp1.My.MyProject.Forms.Hlavni_okno
         okno.Show()
+        vypln(okno, "x", nazkousena)
+        vypln(okno, "", overovane)
         Return okno
     End Function
 
@@ -41,9 +43,7 @@ Public Class HlavniOknoTests
     <Fact>
     Public Sub Vypocet_porovna_obe_struktury()
         Try
-            Dim okno = otevri()
-            vypln(okno, "x", nazkousena)
-            vypln(okno, "", overovana)
+            Dim okno = otevri(overovana)
             Dim okno_vysledku = vypocitej(okno)
 
             Assert.Equal("VYHOVUJE ☺", okno.vysledek_Label.Text)
@@ -70,9 +70,7 @@ Public Class HlavniOknoTests
     <Fact>
     Public Sub Jeden_dilci_vodic_nema_namahani_dilcich_vodicu()
         Try
-            Dim okno = otevri()
-            vypln(okno, "x", nazkousena)
-            vypln(okno, "", jeden_vodic)
+            Dim okno = otevri(jeden_vodic)
             Dim okno_vysledku = vypocitej(okno)
 
             Assert.Equal(0, okno.n_ComboBox.SelectedIndex)
@@ -90,10 +88,8 @@ Public Class HlavniOknoTests
     <Fact>
     Public Sub Zavreni_vysledku_vyzaduje_novy_vypocet()
         Try
-            Dim okno = otevri()
+            Dim okno = otevri(overovana)
             Assert.False(okno.vypocitat_Button.Enabled)
-            vypln(okno, "x", nazkousena)
-            vypln(okno, "", overovana)
             Dim prvni = vypocitej(okno)
             Dim Fm3 = prvni.Fm3_TextBox.Text
 
@@ -116,7 +112,7 @@ Public Class HlavniOknoTests
     <Fact>
     Public Sub Podminky_schema_a_napoveda_se_otevrou()
         Try
-            Dim okno = otevri()
+            Dim okno = otevri(overovana)
             okno.podminky_Button.PerformClick()
             Assert.True(WindowsApp1.My.MyProject.Forms.Podminky.Visible)
             Assert.Contains("zkouškou", WindowsApp1.My.MyProject.Forms.Podminky.Label6.Text)
