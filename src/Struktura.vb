@@ -172,7 +172,9 @@ Public Class Struktura
         Select Case n
 
             Case 1
-                Ws = 0
+                ' A single conductor has no sub-conductors to bend: the infinite modulus makes
+                ' Spoctisigmasd give 0, and NaN where the sub-conductor force is not a number.
+                Ws = Double.PositiveInfinity
 
             Case 2
                 ' Example: bs 10 mm and cs 100 mm give 1.67e-5 m³.

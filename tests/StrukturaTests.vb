@@ -17,5 +17,10 @@ Public Class StrukturaTests
         ' Při nulovém trvání zkratu je t4 = 0 a teplota se nemění
         struktura.Tkr = 0
         Assert.Equal(75.0, struktura.SpoctiOtepleni(75), 9)
+
+        ' Jediný vodič (n = 1) nemá dílčí vodiče: jejich namáhání je 0 a celkové je namáhání hlavních
+        struktura.n = 1
+        Assert.Equal(0.0, struktura.Spoctisigmasd())
+        Assert.Equal(struktura.Spoctisigmamd(), CDbl(struktura.Spoctisigmatotd()))
     End Sub
 End Class
