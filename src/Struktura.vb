@@ -51,11 +51,10 @@ Public Class Struktura
     Public Function SpoctiOtepleni(theta As Double) As Double
         Dim o As Double               'Proudová hustota [A/m2]
         Dim TKoef As Double           'Teplotní koeficient [-]
-        Dim t4 As Double              'Exponent kroku 4 [-]
-        Dim E1e As Double             'Tvrdost zkratu [J/(m4*Celsius)]
-        Dim F1e As Double             'Plocha zkratu [J/(m3*Celsius)]
-        Dim Ee As Double         'Merná hustota materiálu [J/(m3*Celsius)]
-        Dim t4best As Double
+        Dim exponent As Double        'Exponent [-]
+        Dim kappa20 As Double         'Měrná vodivost při 20 °C [S/m]
+        Dim c As Double               'Měrná tepelná kapacita [J/(kg*Celsius)]
+        Dim rho As Double             'Hustota materiálu [kg/m3]
 
 
 
@@ -65,18 +64,18 @@ Public Class Struktura
 
         'Teplotní zatížení zkratem
         TKoef = 0.0039
-        E1e = 56000000.0
-        F1e = 390
-        Ee = 8900
+        kappa20 = 56000000.0
+        c = 390
+        rho = 8900
 
 
-        ' Example: Icw 50 kA on S 1000 mm² gives o = 5e7 A/m². With Tkr 1 s, t4 is about 0.050.
-        t4 = o ^ 2 * Tkr * (TKoef / (E1e * F1e * Ee)) 'Exponent
-        t4best = Math.Pow(2.718281828, t4) 'Exponenciála
+        ' Example: Icw 50 kA on S 1000 mm² gives o = 5e7 A/m². With Tkr 1 s, the exponent is
+        ' about 0.050.
+        exponent = o ^ 2 * Tkr * (TKoef / (kappa20 * c * rho))
 
-        ' With t4 = 0 this returns theta unchanged. For the example above and theta 20 it gives
-        ' about 33.2.
-        Return (-1 + Math.Pow(2.71828, t4) * (1 + TKoef * (theta - 20))) / TKoef + 20
+        ' With an exponent of 0 this returns theta unchanged. For the example above and theta 20 it
+        ' gives about 33.2.
+        Return (-1 + Math.Pow(2.71828, exponent) * (1 + TKoef * (theta - 20))) / TKoef + 20
 
     End Function
 

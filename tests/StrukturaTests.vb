@@ -14,7 +14,7 @@ Public Class StrukturaTests
         struktura.Icw = 100
         Assert.Equal(4.0, struktura.SpoctiFm3() / Fm3, 9)
 
-        ' Při nulovém trvání zkratu je t4 = 0 a teplota se nemění
+        ' Při nulovém trvání zkratu je exponent 0 a teplota se nemění
         struktura.Tkr = 0
         Assert.Equal(75.0, struktura.SpoctiOtepleni(75), 9)
 
