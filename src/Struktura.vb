@@ -110,7 +110,6 @@ Public Class Struktura
         Dim i2 As Double     'Effective value of short-circuit current [kA]
         Dim k1 As Double
         Dim mi0 As Double       'Permeabilité du vide [H/m]
-        Dim pi As Double        'Ludolfovo číslo [-]
         Dim k12 As Double
         Dim t As Double
         Dim k1s As Double
@@ -121,15 +120,14 @@ Public Class Struktura
         ' t is held at 0, so k12 is exactly 2.0 and k1 = 2·√2·I. For Icw 50 kA that is about 141
         ' 421.
         t = 0
-        pi = 3.14159265359
-        mi0 = 4 * pi * 10 ^ -7
-        k12 = (1.02 + 0.98 * (2.718281828 ^ (-3 * t)))
+        mi0 = 4 * Math.PI * 10 ^ -7
+        k12 = (1.02 + 0.98 * (Math.E ^ (-3 * t)))
         k1 = k12 * (Math.Sqrt(2)) * i2
         k1s = Spoctik1s(a, bm, cm)
         aa = a / 1000 / k1s
         ' The result is linear in l and in k1s and quadratic in Icw, so doubling Icw quadruples
         ' the force.
-        Return (mi0 / (2 * pi)) * (Math.Sqrt(3) / 2) * k1 ^ 2 * (l / 1000 / aa)
+        Return (mi0 / (2 * Math.PI)) * (Math.Sqrt(3) / 2) * k1 ^ 2 * (l / 1000 / aa)
     End Function
 
 
@@ -139,26 +137,24 @@ Public Class Struktura
         Dim aaa As Double
         Dim k1 As Double
         Dim mi0 As Double       'Permeabilité du vide [H/m]
-        Dim pi As Double        'Ludolfovo číslo [-]
         Dim k12 As Double
         Dim t As Double
 
         i2 = Icw * 1000
 
         t = 0
-        pi = 3.14159265359
-        mi0 = 4 * pi * 10 ^ -7
+        mi0 = 4 * Math.PI * 10 ^ -7
 
 
         'Výpočet Fs
-        k12 = (1.02 + 0.98 * (2.718281828 ^ (-3 * t)))
+        k12 = (1.02 + 0.98 * (Math.E ^ (-3 * t)))
         k1 = k12 * (Math.Sqrt(2)) * i2
         ' Width and height are passed in the opposite order from SpoctiFm3, so here the ratios are
         ' taken against bs.
         k1s = Spoctik1s(a1s, cs, bs)
         aaa = a1s / 1000 / k1s
         ' The current is split equally over n sub-conductors. An n of 0 divides by zero.
-        Return ((mi0 / (2 * pi)) * ((k1 / n) ^ 2) * (ls / 1000 / aaa))
+        Return ((mi0 / (2 * Math.PI)) * ((k1 / n) ^ 2) * (ls / 1000 / aaa))
 
     End Function
 
