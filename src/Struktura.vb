@@ -12,12 +12,12 @@ Public Class Struktura
     Public cm As Double    'Výška v IPE [mm]
     Public a As Double    'Vzdálenost vodičů [mm]
     Public Tkr As Double   'Trvání zkratu [s]
-    Public l As Double     'Délka úseku [m]
+    Public l As Double     'Délka úseku [mm]
     Public n As Double    'Počet vodících dílčích celků
     Public bs As Double   'Šířka plného vodiče [mm]
     Public cs As Double   'Výška plného vodiče [mm]
     Public a1s As Double   'Dist. nor. dílčího vodiče z ohybu [mm]
-    Public ls As Double      'Vzdálenost od pevného bodu [m]
+    Public ls As Double      'Vzdálenost od pevného bodu [mm]
     Public beta As Double
     Public fy As Double    'Fyzikální charakteristiky materiálu [Mpa]
     Public alfa As Double    'Redukční pomočka k výpočtu [-]
@@ -107,13 +107,13 @@ Public Class Struktura
 
 
     Public Function SpoctiFm3() As Double
-        Dim i2 As Double     'Effective value of short-circuit current [kA]
+        Dim i2 As Double     'Efektivní hodnota zkratového proudu [A]
         Dim k1 As Double
-        Dim mi0 As Double       'Permeabilité du vide [H/m]
+        Dim mi0 As Double       'Permeabilita vakua [H/m]
         Dim k12 As Double
         Dim t As Double
         Dim k1s As Double
-        Dim aa As Double
+        Dim aef As Double       'Účinná vzdálenost hlavních vodičů [m]
 
         'Výpočet Fm3
         i2 = Icw * 1000
@@ -124,19 +124,19 @@ Public Class Struktura
         k12 = (1.02 + 0.98 * (Math.E ^ (-3 * t)))
         k1 = k12 * (Math.Sqrt(2)) * i2
         k1s = Spoctik1s(a, bm, cm)
-        aa = a / 1000 / k1s
+        aef = a / 1000 / k1s
         ' The result is linear in l and in k1s and quadratic in Icw, so doubling Icw quadruples
         ' the force.
-        Return (mi0 / (2 * Math.PI)) * (Math.Sqrt(3) / 2) * k1 ^ 2 * (l / 1000 / aa)
+        Return (mi0 / (2 * Math.PI)) * (Math.Sqrt(3) / 2) * k1 ^ 2 * (l / 1000 / aef)
     End Function
 
 
     Public Function SpoctiFs() As Double
-        Dim i2 As Double         'Effective value of short-circuit current [kA]
+        Dim i2 As Double         'Efektivní hodnota zkratového proudu [A]
         Dim k1s As Double
-        Dim aaa As Double
+        Dim aef As Double       'Účinná vzdálenost dílčích vodičů [m]
         Dim k1 As Double
-        Dim mi0 As Double       'Permeabilité du vide [H/m]
+        Dim mi0 As Double       'Permeabilita vakua [H/m]
         Dim k12 As Double
         Dim t As Double
 
@@ -152,9 +152,9 @@ Public Class Struktura
         ' Width and height are passed in the opposite order from SpoctiFm3, so here the ratios are
         ' taken against bs.
         k1s = Spoctik1s(a1s, cs, bs)
-        aaa = a1s / 1000 / k1s
+        aef = a1s / 1000 / k1s
         ' The current is split equally over n sub-conductors. An n of 0 divides by zero.
-        Return ((mi0 / (2 * Math.PI)) * ((k1 / n) ^ 2) * (ls / 1000 / aaa))
+        Return ((mi0 / (2 * Math.PI)) * ((k1 / n) ^ 2) * (ls / 1000 / aef))
 
     End Function
 
