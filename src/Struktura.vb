@@ -212,16 +212,13 @@ Public Class Struktura
         Return sigmas
     End Function
 
-    ''' <summary>
-    ''' No return type is declared, so callers receive the Double as an Object.
-    ''' </summary>
-    Public Function Spoctisigmatotd()
+    Public Function Spoctisigmatotd() As Double
         Dim sigmat As Double
         sigmat = Spoctisigmasd() + Spoctisigmamd()
         Return sigmat
     End Function
 
-    Public Function SpoctiFrd()
+    Public Function SpoctiFrd() As Double
         Dim Frd As Double
         ' Fm3 is recomputed on each call, because no results are kept between calls.
         Frd = alfa * SpoctiFm3()

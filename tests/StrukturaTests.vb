@@ -21,6 +21,6 @@ Public Class StrukturaTests
         ' Jediný vodič (n = 1) nemá dílčí vodiče: jejich namáhání je 0 a celkové je namáhání hlavních
         struktura.n = 1
         Assert.Equal(0.0, struktura.Spoctisigmasd())
-        Assert.Equal(struktura.Spoctisigmamd(), CDbl(struktura.Spoctisigmatotd()))
+        Assert.Equal(struktura.Spoctisigmamd(), struktura.Spoctisigmatotd())
     End Sub
 End Class
