@@ -11,7 +11,7 @@ Public Class vysledky
 
     End Sub
 
-    Private Sub TextBox1_TextChanged(sender As Object, e As EventArgs) Handles xSigmatotd_TextBox.TextChanged
+    Private Sub xSigmatotd_TextBox_TextChanged(sender As Object, e As EventArgs) Handles xSigmatotd_TextBox.TextChanged
 
     End Sub
     Private Sub vysledky_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -68,11 +68,11 @@ Public Class vysledky
         'Porovnávací funkce- kontroluje výsledné teploty, namáhání hlavních, dílčích, celkové a sílu na podpěry
         'Pokud vše ok vrací TRUE
 
-        If (Convert.ToDouble(xvyslednateplota_TextBox.Text.ToString) < Convert.ToDouble(vyslednateplota_TextBox.Text.ToString)) Or _
-           Convert.ToDouble(xsigmamd_TextBox.Text.ToString) < Convert.ToDouble(Sigmamd_TextBox.Text.ToString) Or _
-           Convert.ToDouble(xSigmasd_TextBox.Text.ToString) < Convert.ToDouble(Sigmasd_TextBox.Text.ToString) Or _
-           Convert.ToDouble(xSigmatotd_TextBox.Text.ToString) < Convert.ToDouble(Sigmatotd_TextBox.Text.ToString) Or _
-           Convert.ToDouble(xFrd_TextBox.Text.ToString) < Convert.ToDouble(Frd_TextBox.Text.ToString) Then
+        If (Convert.ToDouble(xvyslednateplota_TextBox.Text) < Convert.ToDouble(vyslednateplota_TextBox.Text)) Or _
+           Convert.ToDouble(xsigmamd_TextBox.Text) < Convert.ToDouble(Sigmamd_TextBox.Text) Or _
+           Convert.ToDouble(xSigmasd_TextBox.Text) < Convert.ToDouble(Sigmasd_TextBox.Text) Or _
+           Convert.ToDouble(xSigmatotd_TextBox.Text) < Convert.ToDouble(Sigmatotd_TextBox.Text) Or _
+           Convert.ToDouble(xFrd_TextBox.Text) < Convert.ToDouble(Frd_TextBox.Text) Then
             Return False
         Else
             Return True
@@ -86,11 +86,11 @@ Public Class vysledky
         ' With index 0 or xn equal to 1, the partial and total stress marks are hidden and their
         ' values are never converted. Only temperature, main conductor stress and support force
         ' are compared.
-        If Hlavni_okno.n_ComboBox.SelectedIndex = 0 Or Convert.ToDouble(Hlavni_okno.xn_TextBox.Text.ToString) = 1 Then
+        If Hlavni_okno.n_ComboBox.SelectedIndex = 0 Or Convert.ToDouble(Hlavni_okno.xn_TextBox.Text) = 1 Then
             Sigmasd_Label.Visible = False
             Sigmatotd_label.Visible = False
 
-            If Convert.ToDouble(xvyslednateplota_TextBox.Text.ToString) < Convert.ToDouble(vyslednateplota_TextBox.Text.ToString) Then
+            If Convert.ToDouble(xvyslednateplota_TextBox.Text) < Convert.ToDouble(vyslednateplota_TextBox.Text) Then
                 vyslednateplota_label.Text = "<"
                 vyslednateplota_label.ForeColor = Color.Red
             Else
@@ -98,7 +98,7 @@ Public Class vysledky
                 vyslednateplota_label.ForeColor = Color.Green
             End If
 
-            If Convert.ToDouble(xsigmamd_TextBox.Text.ToString) < Convert.ToDouble(Sigmamd_TextBox.Text.ToString) Then
+            If Convert.ToDouble(xsigmamd_TextBox.Text) < Convert.ToDouble(Sigmamd_TextBox.Text) Then
                 sigmamd_Label.Text = "<"
                 sigmamd_Label.ForeColor = Color.Red
             Else
@@ -106,7 +106,7 @@ Public Class vysledky
                 sigmamd_Label.ForeColor = Color.Green
             End If
 
-            If Convert.ToDouble(xFrd_TextBox.Text.ToString) < Convert.ToDouble(Frd_TextBox.Text.ToString) Then
+            If Convert.ToDouble(xFrd_TextBox.Text) < Convert.ToDouble(Frd_TextBox.Text) Then
                 Frd_Label.Text = "<"
                 Frd_Label.ForeColor = Color.Red
             Else
@@ -114,7 +114,7 @@ Public Class vysledky
                 Frd_Label.ForeColor = Color.Green
             End If
         Else
-            If Convert.ToDouble(xvyslednateplota_TextBox.Text.ToString) < Convert.ToDouble(vyslednateplota_TextBox.Text.ToString) Then
+            If Convert.ToDouble(xvyslednateplota_TextBox.Text) < Convert.ToDouble(vyslednateplota_TextBox.Text) Then
                 vyslednateplota_label.Text = "<"
                 vyslednateplota_label.ForeColor = Color.Red
             Else
@@ -122,7 +122,7 @@ Public Class vysledky
                 vyslednateplota_label.ForeColor = Color.Green
             End If
 
-            If Convert.ToDouble(xsigmamd_TextBox.Text.ToString) < Convert.ToDouble(Sigmamd_TextBox.Text.ToString) Then
+            If Convert.ToDouble(xsigmamd_TextBox.Text) < Convert.ToDouble(Sigmamd_TextBox.Text) Then
                 sigmamd_Label.Text = "<"
                 sigmamd_Label.ForeColor = Color.Red
             Else
@@ -130,7 +130,7 @@ Public Class vysledky
                 sigmamd_Label.ForeColor = Color.Green
             End If
 
-            If Convert.ToDouble(xSigmasd_TextBox.Text.ToString) < Convert.ToDouble(Sigmasd_TextBox.Text.ToString) Then
+            If Convert.ToDouble(xSigmasd_TextBox.Text) < Convert.ToDouble(Sigmasd_TextBox.Text) Then
                 Sigmasd_Label.Text = "<"
                 Sigmasd_Label.ForeColor = Color.Red
             Else
@@ -138,7 +138,7 @@ Public Class vysledky
                 Sigmasd_Label.ForeColor = Color.Green
             End If
 
-            If Convert.ToDouble(xSigmatotd_TextBox.Text.ToString) < Convert.ToDouble(Sigmatotd_TextBox.Text.ToString) Then
+            If Convert.ToDouble(xSigmatotd_TextBox.Text) < Convert.ToDouble(Sigmatotd_TextBox.Text) Then
                 Sigmatotd_label.Text = "<"
                 Sigmatotd_label.ForeColor = Color.Red
             Else
@@ -146,7 +146,7 @@ Public Class vysledky
                 Sigmatotd_label.ForeColor = Color.Green
             End If
 
-            If Convert.ToDouble(xFrd_TextBox.Text.ToString) < Convert.ToDouble(Frd_TextBox.Text.ToString) Then
+            If Convert.ToDouble(xFrd_TextBox.Text) < Convert.ToDouble(Frd_TextBox.Text) Then
                 Frd_Label.Text = "<"
                 Frd_Label.ForeColor = Color.Red
             Else
