@@ -108,26 +108,26 @@ Public Class Struktura
 
     Public Function SpoctiFm3() As Double
         Dim i2 As Double     'Efektivní hodnota zkratového proudu [A]
-        Dim k1 As Double
+        Dim ip As Double        'Nárazový zkratový proud [A]
         Dim mi0 As Double       'Permeabilita vakua [H/m]
-        Dim k12 As Double
-        Dim t As Double
+        Dim kappa As Double     'Nárazový součinitel [-]
+        Dim RX As Double        'Poměr R/X [-]
         Dim k1s As Double
         Dim aef As Double       'Účinná vzdálenost hlavních vodičů [m]
 
         'Výpočet Fm3
         i2 = Icw * 1000
-        ' t is held at 0, so k12 is exactly 2.0 and k1 = 2·√2·I. For Icw 50 kA that is about 141
-        ' 421.
-        t = 0
+        ' RX is held at 0, so kappa is exactly 2.0 and ip = 2·√2·I. For Icw 50 kA that is about
+        ' 141 421.
+        RX = 0
         mi0 = 4 * Math.PI * 10 ^ -7
-        k12 = (1.02 + 0.98 * (Math.E ^ (-3 * t)))
-        k1 = k12 * (Math.Sqrt(2)) * i2
+        kappa = (1.02 + 0.98 * (Math.E ^ (-3 * RX)))
+        ip = kappa * (Math.Sqrt(2)) * i2
         k1s = Spoctik1s(a, bm, cm)
         aef = a / 1000 / k1s
         ' The result is linear in l and in k1s and quadratic in Icw, so doubling Icw quadruples
         ' the force.
-        Return (mi0 / (2 * Math.PI)) * (Math.Sqrt(3) / 2) * k1 ^ 2 * (l / 1000 / aef)
+        Return (mi0 / (2 * Math.PI)) * (Math.Sqrt(3) / 2) * ip ^ 2 * (l / 1000 / aef)
     End Function
 
 
@@ -135,26 +135,26 @@ Public Class Struktura
         Dim i2 As Double         'Efektivní hodnota zkratového proudu [A]
         Dim k1s As Double
         Dim aef As Double       'Účinná vzdálenost dílčích vodičů [m]
-        Dim k1 As Double
+        Dim ip As Double        'Nárazový zkratový proud [A]
         Dim mi0 As Double       'Permeabilita vakua [H/m]
-        Dim k12 As Double
-        Dim t As Double
+        Dim kappa As Double     'Nárazový součinitel [-]
+        Dim RX As Double        'Poměr R/X [-]
 
         i2 = Icw * 1000
 
-        t = 0
+        RX = 0
         mi0 = 4 * Math.PI * 10 ^ -7
 
 
         'Výpočet Fs
-        k12 = (1.02 + 0.98 * (Math.E ^ (-3 * t)))
-        k1 = k12 * (Math.Sqrt(2)) * i2
+        kappa = (1.02 + 0.98 * (Math.E ^ (-3 * RX)))
+        ip = kappa * (Math.Sqrt(2)) * i2
         ' Width and height are passed in the opposite order from SpoctiFm3, so here the ratios are
         ' taken against bs.
         k1s = Spoctik1s(a1s, cs, bs)
         aef = a1s / 1000 / k1s
         ' The current is split equally over n sub-conductors. An n of 0 divides by zero.
-        Return ((mi0 / (2 * Math.PI)) * ((k1 / n) ^ 2) * (ls / 1000 / aef))
+        Return ((mi0 / (2 * Math.PI)) * ((ip / n) ^ 2) * (ls / 1000 / aef))
 
     End Function
 
