@@ -52,8 +52,8 @@ Public Class HlavniOknoTests
             For Each znamenko In {okno_vysledku.vyslednateplota_label, okno_vysledku.sigmamd_Label, okno_vysledku.Sigmasd_Label, okno_vysledku.Sigmatotd_label, okno_vysledku.Frd_Label}
                 Assert.Equal("≥", znamenko.Text)
             Next
-            ' 40 kA na 1000 mm² po 1 s: t4 = (4e7)² · 0.0039 / (56e6 · 390 · 8900) = 0.03210,
-            ' (e^t4 - 1) / 0.0039 + 20 = 28.37 °C
+            ' 40 kA na 1000 mm² po 1 s: exponent = (4e7)² · 0.0039 / (56e6 · 390 · 8900) = 0.03210,
+            ' (e^exponent - 1) / 0.0039 + 20 = 28.37 °C
             Assert.Equal(28.37, CDbl(okno_vysledku.vyslednateplota_TextBox.Text))
 
             okno_vysledku.Close()
